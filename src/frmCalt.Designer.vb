@@ -156,6 +156,7 @@ Partial Class frmCalt
         Me.GroupBox14.Size = New System.Drawing.Size(564, 344)
         Me.GroupBox14.TabIndex = 30
         Me.GroupBox14.TabStop = False
+        Me.GroupBox14.Visible = False
         '
         'Label20
         '

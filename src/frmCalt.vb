@@ -88,10 +88,13 @@ Public Class frmCalt
             MsgBox("Los campos con asterisco son obligatorios, favor de verificar.")
             Exit Sub
         End If
-        ' The text is converted to a number for this comparison, so non-numeric text throws here
-        ' rather than showing a message.
-        If (txtCircuitos.Text <= 0) Then
+        ' The text is converted to a number for the comparison, so it is checked to be numeric first.
+        If Not IsNumeric(txtCircuitos.Text) Then
+            MsgBox("El número de circuitos debe ser numérico.")
+        ElseIf (txtCircuitos.Text <= 0) Then
             MsgBox("El número de circuitos no puede ser igual o menor a cero.")
+        ElseIf txtNumFolio.Text.Length < 3 Then
+            MsgBox("El número de folio debe tener al menos tres caracteres.")
         Else
             Dim claseCalt As New calt.CALT
             Dim requestEF As New calt.RequestEnviodeFolioRecintoTerminal
@@ -99,7 +102,7 @@ Public Class frmCalt
             requestEF.Folio.NumFolio = txtNumFolio.Text
 
             ' The recinto is the first three characters of the folio number, e.g. "ABC0001" gives
-            ' "ABC". A folio shorter than three characters throws here, outside the Try.
+            ' "ABC"; a shorter folio number was turned away above.
             Dim strRecinto As String = txtNumFolio.Text.Substring(0, 3)
 
             requestEF.Folio.Recinto = strRecinto
@@ -108,11 +111,11 @@ Public Class frmCalt
             requestEF.Folio.TipoTrafico = txtTrafico.Text
             requestEF.Folio.FechaHoraProgramada = txtFecHoraProg.Text
 
-            If Not arrRFCEmpresa Is Nothing AndAlso arrRFCEmpresa.Count > 0 Then
-                ' The array is sized by arrRFCEmpresa, but the RFC values come from the grid rows,
-                ' so both must hold the same count.
-                ReDim requestEF.Folio.FoliosRFC(arrRFCEmpresa.Count - 1)
-                For ll As Int32 = 0 To arrRFCEmpresa.Count - 1
+            If Not data Is Nothing AndAlso data.Rows.Count > 0 Then
+                ' The array is sized by the table behind the grid, so rows deleted in the grid are
+                ' not sent and the row for new entries is never read.
+                ReDim requestEF.Folio.FoliosRFC(data.Rows.Count - 1)
+                For ll As Int32 = 0 To data.Rows.Count - 1
                     requestEF.Folio.FoliosRFC(ll) = New calt.FoliosRFC
                     requestEF.Folio.FoliosRFC(ll).Num_Folio = txtNumFolio.Text
                     requestEF.Folio.FoliosRFC(ll).RFC_Empresa = DataGridView1.Rows(ll).Cells(0).Value

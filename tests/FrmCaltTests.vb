@@ -34,7 +34,7 @@ Public Class FrmCaltTests
     End Sub
 
     <Fact>
-    Public Sub GuardarSinCampoObligatorioOConCeroCircuitosNoEnviaNada()
+    Public Sub GuardarSinCampoObligatorioOConCircuitosOFolioInvalidosNoEnviaNada()
         Using forma = Abrir()
             forma.txtNumFolio.Text = "VAC0001"
             forma.txtFecHoraProg.Text = "2026-12-16 10:00"
@@ -42,8 +42,14 @@ Public Class FrmCaltTests
             forma.txtTrafico.Text = "IMPO"
             forma.txtCircuitos.Text = "0"
             Pulsar(forma.cmdGuardar)
+            forma.txtCircuitos.Text = "dos"
+            Pulsar(forma.cmdGuardar)
+            forma.txtCircuitos.Text = "1"
+            forma.txtNumFolio.Text = "VA"
+            Pulsar(forma.cmdGuardar)
         End Using
         Assert.Empty(Consultar("VAC"))
+        Assert.Empty(Consultar("VA"))
     End Sub
 
     <Fact>
@@ -86,10 +92,8 @@ Public Class FrmCaltTests
         Enviar("EFO0001")
         Using forma = Abrir()
             forma.TabControl1.SelectedTab = forma.TabPage5
-            forma.TextBox2.Text = "EFO0001"
-            forma.TextBox1.Text = "EN PATIO"
-            Pulsar(forma.Button1)
-            Assert.Equal("EN PATIO", Consultar("EFO").Single().EstadoRecinto)
+            Dim enBoton As Drawing.Point = forma.cmdNotificarFe.Location + New Drawing.Size(5, 5)
+            Assert.Same(forma.cmdNotificarFe, forma.GroupBox13.GetChildAtPoint(enBoton, GetChildAtPointSkip.Invisible))
             forma.txtNumFolioFE.Text = "EFO0001"
             forma.txtEstadoRecFE.Text = "LIBERADO"
             Pulsar(forma.cmdNotificarFe)
